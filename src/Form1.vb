@@ -81,7 +81,7 @@ Public Class Form1
             FXAA.Checked = True
         ElseIf dico3("ProxyLibrary").ToUpper = "SMAA.DLL" Then
             SMAA.Checked = True
-        ElseIf dico3("ProxyLibrary").ToUpper = "NOAA" Then
+        ElseIf dico3("ProxyLibrary") = "" Then
             NOAA.Checked = True
         End If
 

@@ -85,7 +85,7 @@ Class Options
     ''' An unknown name returns a default UneOption, with nom and data Nothing and type commmentaire
     ''' (0).
     ''' </summary>
-    Default Public ReadOnly Property getOption(ByVal nom As String) As UneOption
+    Default Public ReadOnly Property item(ByVal nom As String) As UneOption
         Get
             Dim resultat As UneOption
             hashOptions.TryGetValue(nom, resultat)
