@@ -5,6 +5,9 @@
 Public Class JobTests
     Inherits GameTest
 
+    ''' <summary>The four live files, in the order Save writes them.</summary>
+    Private Shared ReadOnly names As String() = {"iceconfig.ini", "iceshader.fx", "option.txt", "icebloom.fx"}
+
     <Fact>
     Public Sub Start_ShowsTheValuesOfTheFourFiles()
         Dim form As Form1 = Open()
@@ -125,7 +128,6 @@ Public Class JobTests
     Public Sub Save_WritesAllFourFilesBackAndKeepsWhatItDoesNotEdit()
         File.AppendAllText("iceshader.fx", "int Samples = 8;" & vbLf & "float2 Offset = float2(1.5, 2.0);" & vbLf & "float4 PS() : COLOR { return 0; }" & vbLf &
                            StrDup(135, vbLf) & "#define LATE 1" & vbCrLf & "float Late=3;")
-        Dim names As String() = {"iceconfig.ini", "iceshader.fx", "option.txt", "icebloom.fx"}
         Dim before As String() = names.Select(AddressOf Text).ToArray()
         Dim form As Form1 = Open()
         Array.ForEach(names, AddressOf File.Delete)
@@ -138,7 +140,6 @@ Public Class JobTests
 
     <Fact>
     Public Sub SetDefault_ShowsTheDefaultsAndWritesThemOnSave()
-        Dim names As String() = {"iceconfig.ini", "iceshader.fx", "option.txt", "icebloom.fx"}
         Dim live As String() = names.Select(AddressOf Text).ToArray()
         Dim form As Form1 = Open()
         ' The defaults turn in-game editing on, which warns.
