@@ -96,7 +96,7 @@ Class Options
 
     Public Sub lireFichierFx(ByVal cheminFichier As String, Optional nbLigne As Integer = -1)
 
-        Dim ecrivain As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(cheminFichier)
+        Dim ecrivain As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(cheminFichier, System.Text.Encoding.GetEncoding("Windows-1252"))
 
         typeFichier = FichierType.shader
 
@@ -116,8 +116,8 @@ Class Options
                     option_ = New UneOption
                     option_.type = OptionType.define
 
-                    ' "#define SSAO" gives "SSAO".
-                    option_.nom = ligne.Split(" "c).ElementAt(1)
+                    ' "#define SSAO" gives "SSAO", and "#define SAMPLES 8" gives "SAMPLES".
+                    option_.nom = Text.RegularExpressions.Regex.Split(ligne, "[ \t]").ElementAt(1)
 
                     Dim defineStatuts As Boolean
                     option_.data = New ArrayList
@@ -126,8 +126,10 @@ Class Options
                     Else
                         defineStatuts = True
                     End If
-                    ' data(0) holds True when active, False when written as "//#define".
+                    ' data(0) holds True when active, False when written as "//#define". data(1)
+                    ' keeps what follows the name, such as " 8", for the writer.
                     option_.data.Add(defineStatuts)
+                    option_.data.Add(Text.RegularExpressions.Regex.Match(ligne, "define[ \t]\S*(.*)").Groups(1).Value)
                     Me.addOption(option_)
 
                 ElseIf Text.RegularExpressions.Regex.IsMatch(ligne, "^int[ \t]") Then
@@ -159,14 +161,14 @@ Class Options
                     option_.data.Add(valeursFloat2(0).Value.Replace("(", "").Replace(",", ""))
                     option_.data.Add(valeursFloat2(1).Value.Replace("(", "").Replace(",", ""))
                     Me.addOption(option_)
-                ElseIf Text.RegularExpressions.Regex.IsMatch(ligne, "^float[ \t]") Then
+                ElseIf Text.RegularExpressions.Regex.IsMatch(ligne, "^float[ \t]\w+[ \t]*=") Then
                     option_ = New UneOption
                     option_.type = OptionType.float
 
                     option_.nom = Text.RegularExpressions.Regex.Split(ligne, "[ \t]").ElementAt(1)
 
-                    ' "float f = 0.75;" gives "0.75".
-                    Dim ValeurFloat As String = Text.RegularExpressions.Regex.Match(ligne, "\d+[\.]?\d*").Groups(0).Value
+                    ' "float f = 0.75;" gives "0.75", and "float f2 = -1;" gives "-1".
+                    Dim ValeurFloat As String = Text.RegularExpressions.Regex.Match(ligne, "=[ \t]*(-?\d+[\.]?\d*)").Groups(1).Value
 
                     option_.data = New ArrayList
                     option_.data.Add(ValeurFloat)
@@ -219,7 +221,7 @@ Class Options
                 If Boolean.Parse(option_.data(0)) = False Then
                     ecrivain.Write("//")
                 End If
-                ecrivain.WriteLine("#define " + option_.nom)
+                ecrivain.WriteLine("#define " + option_.nom + option_.data(1))
 
             ElseIf option_.type = OptionType.int Then
                 ecrivain.WriteLine("int " + option_.nom + " = " + option_.data(0).Replace(" ", "") + ";")
@@ -253,7 +255,7 @@ Class Options
 
     Public Sub lireFichierINI(ByVal cheminFichier As String)
 
-        Dim ecrivain As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(cheminFichier)
+        Dim ecrivain As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(cheminFichier, System.Text.Encoding.GetEncoding("Windows-1252"))
 
         typeFichier = FichierType.ini
 
@@ -289,7 +291,7 @@ Class Options
             ElseIf ligne.Contains("=") Then
 
                 Dim cleCouple As String = ligne.Split("="c).ElementAt(0)
-                Dim valeurCouple As String = ligne.Split("="c).ElementAt(1)
+                Dim valeurCouple As String = ligne.Substring(ligne.IndexOf("=") + 1)
 
                 ' A key repeated within one section makes Add throw.
                 cpl.Add(cleCouple, valeurCouple)

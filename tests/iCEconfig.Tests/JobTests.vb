@@ -122,12 +122,14 @@ Public Class JobTests
 
     ''' <summary>
     ''' The files are deleted once read, so that Save must write each; iceshader.fx gets lines that
-    ''' Options does not edit, and text past the 153 lines read that it would change if it read it.
+    ''' Options does not edit (a digit in a name, a sign, a function, a define's value), and text
+    ''' past the 153 lines read that it would change if it read it.
     ''' </summary>
     <Fact>
     Public Sub Save_WritesAllFourFilesBackAndKeepsWhatItDoesNotEdit()
         File.AppendAllText("iceshader.fx", "int Samples = 8;" & vbLf & "float2 Offset = float2(1.5, 2.0);" & vbLf & "float4 PS() : COLOR { return 0; }" & vbLf &
-                           StrDup(135, vbLf) & "#define LATE 1" & vbCrLf & "float Late=3;")
+                           "float Bloom2Mix = 1.5;" & vbLf & "float Bias = -0.5;" & vbLf & "float Luma(float3 c) { return c.g; }" & vbLf & "#define SAMPLES 8" & vbLf &
+                           StrDup(131, vbLf) & "#define LATE 1" & vbCrLf & "float Late=3;")
         Dim before As String() = names.Select(AddressOf Text).ToArray()
         Dim form As Form1 = Open()
         Array.ForEach(names, AddressOf File.Delete)

@@ -6,19 +6,20 @@ Public Class RuleTests
     Inherits GameTest
 
     ''' <summary>
-    ''' Six lines are read; the rest would lose its value if read as a define, and comes back as it is.
+    ''' The first nine lines are read; the rest would lose its value if read as a define, and comes back as it is.
     ''' </summary>
     <Fact>
     Public Sub ShaderFormat_ReadsEachLineKindAndWritesItBack()
-        File.WriteAllText("s.fx", String.Join(vbLf, "// note", "#define ON", "//#define OFF", "int Count = 8;", "float Amount = 0.75;", "float2 Offset = float2(1.5, 2);", "return x;", "", "#define LATE 1") & vbLf)
+        File.WriteAllText("s.fx", String.Join(vbLf, "// note", "#define ON", "//#define OFF", "#define" & vbTab & "TAB", "int Count = 8;", "float Amount = 0.75;", "float2 Offset = float2(1.5, 2);", "return x;", "", "#define LATE 1") & vbLf)
         Dim fx As New Options
-        fx.lireFichierFx("s.fx", 8)
+        fx.lireFichierFx("s.fx", 9)
         Assert.Equal(True, fx("ON").data(0))
         Assert.Equal(False, fx("OFF").data(0))
+        Assert.Equal(True, fx("TAB").data(0))
         Assert.Equal("8 ", fx("Count").data(0))
         Assert.Equal("0.75", fx("Amount").data(0))
         Assert.Equal({"1.5", " 2"}, fx("Offset").data.ToArray())
-        Assert.Equal("return x;", fx("Ligne6").data(0))
+        Assert.Equal("return x;", fx("Ligne7").data(0))
         Assert.Null(fx("LATE").data)
 
         fx("ON").data(0) = "false"
@@ -27,7 +28,7 @@ Public Class RuleTests
         fx("Amount").data(0) = "1,25"
         fx("Offset").data(1) = "0,5"
         fx.ecrireFichierFx("s.fx")
-        Assert.Equal(String.Join(vbLf, "// note", "//#define ON", "#define OFF", "int Count = 12;", "float Amount = 1.25;", "float2 Offset = float2(1.5, 0.5);", "return x;", "", "#define LATE 1") & vbLf, Text("s.fx"))
+        Assert.Equal(String.Join(vbLf, "// note", "//#define ON", "#define OFF", "#define TAB", "int Count = 12;", "float Amount = 1.25;", "float2 Offset = float2(1.5, 0.5);", "return x;", "", "#define LATE 1") & vbLf, Text("s.fx"))
     End Sub
 
     <Fact>
