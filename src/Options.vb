@@ -96,16 +96,16 @@ Class Options
 
     Public Sub lireFichierFx(ByVal cheminFichier As String, Optional nbLigne As Integer = -1)
 
-        Dim ecrivain As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(cheminFichier, System.Text.Encoding.GetEncoding("Windows-1252"))
+        Dim lecteur As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(cheminFichier, System.Text.Encoding.GetEncoding("Windows-1252"))
 
         typeFichier = FichierType.shader
 
         Dim ligne As String
 
         Dim i As Integer = 0
-        Do While ecrivain.EndOfStream = False And (nbLigne = -1 Or (nbLigne = -1) = False And i < nbLigne)
+        Do While lecteur.EndOfStream = False And (nbLigne = -1 Or i < nbLigne)
 
-            ligne = ecrivain.ReadLine()
+            ligne = lecteur.ReadLine()
 
             Dim option_ As UneOption
 
@@ -202,12 +202,12 @@ Class Options
             i += 1
         Loop
 
-        If ecrivain.EndOfStream = False Then
+        If lecteur.EndOfStream = False Then
             ' Unread lines are kept verbatim and appended on write.
-            reste = ecrivain.ReadToEnd()
+            reste = lecteur.ReadToEnd()
         End If
 
-        ecrivain.Close()
+        lecteur.Close()
     End Sub
 
 
@@ -255,16 +255,16 @@ Class Options
 
     Public Sub lireFichierINI(ByVal cheminFichier As String)
 
-        Dim ecrivain As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(cheminFichier, System.Text.Encoding.GetEncoding("Windows-1252"))
+        Dim lecteur As IO.StreamReader = My.Computer.FileSystem.OpenTextFileReader(cheminFichier, System.Text.Encoding.GetEncoding("Windows-1252"))
 
         typeFichier = FichierType.ini
 
         Dim ligne As String
         Dim cpl As Dictionary(Of String, String) = Nothing
 
-        Do Until ecrivain.EndOfStream = True
+        Do Until lecteur.EndOfStream = True
 
-            ligne = ecrivain.ReadLine()
+            ligne = lecteur.ReadLine()
 
             If ligne.StartsWith("//") Then
                 Dim option_ As New UneOption
@@ -300,7 +300,7 @@ Class Options
         Loop
 
 
-        ecrivain.Close()
+        lecteur.Close()
     End Sub
 
 
