@@ -21,67 +21,67 @@ Public Class Form1
     ''' </summary>
     Private Sub update_form()
 
-        Dim dico As Dictionary(Of String, String)
-        Dim dico2 As Dictionary(Of String, String)
-        Dim dico3 As Dictionary(Of String, String)
-        Dim dico4 As Dictionary(Of String, String)
-        Dim dico5 As Dictionary(Of String, String)
+        Dim dicoEffect As Dictionary(Of String, String)
+        Dim dicoGlobal As Dictionary(Of String, String)
+        Dim dicoProxy As Dictionary(Of String, String)
+        Dim dicoShadow As Dictionary(Of String, String)
+        Dim dicoSsao As Dictionary(Of String, String)
         Dim tempstr As String
         Dim objoption As UneOption
 
         ' Boolean.Parse accepts only true or false, in any case, so any other text throws here. A
         ' missing section or key throws as well.
         objoption = fichierINI.item("GLOBAL")
-        dico2 = objoption.data(0)
-        If Boolean.Parse(dico2("CyclicConfigReading")) Then
+        dicoGlobal = objoption.data(0)
+        If Boolean.Parse(dicoGlobal("CyclicConfigReading")) Then
             CYCLIC_ON.Checked = True
         Else
             CYCLIC_OFF.Checked = True
         End If
 
         objoption = fichierINI.item("EFFECT")
-        dico = objoption.data(0)
-        If Boolean.Parse(dico("EnableAmbientOcclusion")) Then
+        dicoEffect = objoption.data(0)
+        If Boolean.Parse(dicoEffect("EnableAmbientOcclusion")) Then
             SSAO_ON.Checked = True
         Else
             SSAO_OFF.Checked = True
         End If
 
         objoption = fichierINI.item("SSAO_SSIL")
-        dico5 = objoption.data(0)
+        dicoSsao = objoption.data(0)
         ' A preset is recognised only when all four strings match exactly, so "0.30" matches
         ' nothing. When nothing matches, no quality button is checked. High and Ultra share
         ' FilterQuality "0" and differ in the other three keys.
-        If dico5("SamplingQuality") = "2" And dico5("SizeScale") = "0.3" And dico5("SourceTexturesScale") = "0.3" And dico5("FilterQuality") = "2" Then
+        If dicoSsao("SamplingQuality") = "2" And dicoSsao("SizeScale") = "0.3" And dicoSsao("SourceTexturesScale") = "0.3" And dicoSsao("FilterQuality") = "2" Then
             SSAOLOW.Checked = True
-        ElseIf dico5("SamplingQuality") = "1" And dico5("SizeScale") = "0.4" And dico5("SourceTexturesScale") = "0.4" And dico5("FilterQuality") = "1" Then
+        ElseIf dicoSsao("SamplingQuality") = "1" And dicoSsao("SizeScale") = "0.4" And dicoSsao("SourceTexturesScale") = "0.4" And dicoSsao("FilterQuality") = "1" Then
             SSAOMID.Checked = True
-        ElseIf dico5("SamplingQuality") = "0" And dico5("SizeScale") = "0.5" And dico5("SourceTexturesScale") = "0.5" And dico5("FilterQuality") = "0" Then
+        ElseIf dicoSsao("SamplingQuality") = "0" And dicoSsao("SizeScale") = "0.5" And dicoSsao("SourceTexturesScale") = "0.5" And dicoSsao("FilterQuality") = "0" Then
             SSAOHI.Checked = True
-        ElseIf dico5("SamplingQuality") = "-1" And dico5("SizeScale") = "1" And dico5("SourceTexturesScale") = "1" And dico5("FilterQuality") = "0" Then
+        ElseIf dicoSsao("SamplingQuality") = "-1" And dicoSsao("SizeScale") = "1" And dicoSsao("SourceTexturesScale") = "1" And dicoSsao("FilterQuality") = "0" Then
             SSAOULTRA.Checked = True
         End If
 
         objoption = fichierINI.item("SHADOW")
-        dico4 = objoption.data(0)
+        dicoShadow = objoption.data(0)
 
         ' Lower numbers mean higher quality here: 2 is Low, 0 is High.
-        If dico4("FilterQuality") = "2" Then
+        If dicoShadow("FilterQuality") = "2" Then
             SHADOWLOW.Checked = True
-        ElseIf dico4("FilterQuality") = "1" Then
+        ElseIf dicoShadow("FilterQuality") = "1" Then
             SHADOWMID.Checked = True
-        ElseIf dico4("FilterQuality") = "0" Then
+        ElseIf dicoShadow("FilterQuality") = "0" Then
             SHADOWHI.Checked = True
         End If
 
         objoption = fichierINI.item("PROXY")
-        dico3 = objoption.data(0)
+        dicoProxy = objoption.data(0)
         ' ToUpper makes the file name case-insensitive, so "smaa.dll" still selects SMAA.
-        If dico3("ProxyLibrary").ToUpper = "FXAA.DLL" Then
+        If dicoProxy("ProxyLibrary").ToUpper = "FXAA.DLL" Then
             FXAA.Checked = True
-        ElseIf dico3("ProxyLibrary").ToUpper = "SMAA.DLL" Then
+        ElseIf dicoProxy("ProxyLibrary").ToUpper = "SMAA.DLL" Then
             SMAA.Checked = True
-        ElseIf dico3("ProxyLibrary") = "" Then
+        ElseIf dicoProxy("ProxyLibrary") = "" Then
             NOAA.Checked = True
         End If
 
@@ -202,7 +202,7 @@ Public Class Form1
     ''' Bound to Click rather than CheckedChanged, so update_form checking this button writes
     ''' nothing back.
     ''' </summary>
-    Private Sub RadioButton1_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton1.Click
+    Private Sub RadioButton1_Click(sender As Object, e As EventArgs) Handles RadioButton1.Click
         If Not IsNothing(fichierFX) Then
             ' Boolean.Parse ignores case, so "True" and "false" both read back.
             fichierFX.item("DEPTH_OF_FIELD").data(0) = "True"
@@ -210,7 +210,7 @@ Public Class Form1
     End Sub
 
 
-    Private Sub RadioButton2_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButton2.Click
+    Private Sub RadioButton2_Click(sender As Object, e As EventArgs) Handles RadioButton2.Click
         If Not IsNothing(fichierFX) Then
             fichierFX.item("DEPTH_OF_FIELD").data(0) = "false"
         End If
