@@ -556,11 +556,10 @@ Public Class Form1
     ''' decimal mark.
     ''' </summary>
     Function tryParse(ByRef chaine As String) As Decimal
-        Dim ex As Exception
         Try
             tryParse = Decimal.Parse(chaine)
 
-        Catch ex
+        Catch
             ' A failure here is not caught and propagates out of update_form.
             tryParse = Decimal.Parse(chaine.Replace(".", ","))
         End Try
